@@ -747,5 +747,38 @@ Partial Public Class Guitar_Drum_Trainer_2
 
         UpdateEqualizer()
     End Sub
+    ''' <summary>
+    ''' Each band's tooltip shows its centre frequency and its gain.
+    ''' </summary>
+    Private Sub doEqToolTip()
+        Dim eq() As Infragistics.Win.UltraWinScrollBar.UltraScrollBar = {uscrEqA, uscrEqB, uscrEqC, uscrEqD, uscrEqE, uscrEqF, uscrEqG, uscrEqH, _
+            uscrEqI, uscrEqJ, uscrEqK, uscrEqL, uscrEqM, uscrEqN, uscrEqO, uscrEqP}
+        For i As Integer = 0 To 15 Step 1
+            ttpTips.SetToolTip(eq(i), Bands(i).fCenter & " Hz: " & eq(i).Value & " dB")
+        Next
+    End Sub
+#End Region
+
+#Region "MENUS AND WINDOWS"
+    ' Exit goes through tmrExit, so the menu has closed before the window does.
+    Private Sub mnuExit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuExit.Click
+        tmrExit.Enabled = True
+    End Sub
+
+    Private Sub tmrExit_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrExit.Tick
+        tmrExit.Enabled = False
+        Me.Close()
+    End Sub
+
+    Private Sub mnuDonate_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles mnuDonate.Click
+        Dim donate As New frmDonate
+        donate.ShowDialog(Me)
+    End Sub
+
+    Private Sub btnVis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVis.Click
+        If VisWin Is Nothing OrElse VisWin.IsDisposed Then VisWin = New frmVis
+        VisWin.Channel = strmFX
+        VisWin.Show()
+    End Sub
 #End Region
 End Class
