@@ -2,10 +2,8 @@
 ' No sound device exists and it makes no sound: files are really decoded (WAV, MP3, Ogg Vorbis),
 ' positions advance with the clock, and every change of what the device would play is written
 ' as one line to standard error.
-Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO
-Imports System.Linq
 
 Namespace BassLib2
 

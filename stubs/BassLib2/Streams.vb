@@ -1,7 +1,6 @@
 ' Stand-in for the BassLib2 wrapper of BASS and BASS_FX: the streams behind its handles.
 ' No sound device exists and it makes no sound; files are decoded only to learn their format and
 ' length and to read peak levels. WAV through NAudio.Core, MP3 through NLayer, Ogg Vorbis through NVorbis.
-Imports System.Collections.Generic
 Imports System.Globalization
 Imports System.IO
 Imports NAudio.Wave

@@ -2,8 +2,6 @@
 ' serves. Written from the callers in src/Guitar_Drum_Trainer_2*.vb: only the members they use.
 ' UltraScrollBar wraps a WinForms HScrollBar or VScrollBar (chosen by its shape), UltraProgressBar
 ' draws itself and, unlike WinForms' ProgressBar, allows a negative Minimum.
-Imports System.Drawing
-Imports System.Windows.Forms
 
 Namespace Infragistics.Win.UltraWinScrollBar
 
