@@ -525,13 +525,13 @@ Partial Public Class Guitar_Drum_Trainer_2
     End Sub
 
     Private Sub uscrStartLoop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uscrStartLoop.ValueChanged
-        ' Trailing zeros are cut from the TimeSpan text, so 1.5 seconds shows as 00:00:01.5
-        ' instead of 00:00:01.5000000.
-        txtStartLoop.Text = TimeSpan.FromSeconds(BASS_ChannelBytes2Seconds(strm, uscrStartLoop.Value)).ToString.TrimEnd("0"c)
+        ' Trailing zeros are cut from the fraction only, so 1.5 seconds shows as 00:00:01.5
+        ' instead of 00:00:01.5000000, and 10 seconds as 00:00:10.
+        txtStartLoop.Text = TimeSpan.FromSeconds(BASS_ChannelBytes2Seconds(strm, uscrStartLoop.Value)).ToString("hh\:mm\:ss\.FFFFFFF").TrimEnd("."c)
     End Sub
 
     Private Sub uscrEndLoop_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles uscrEndLoop.ValueChanged
-        txtEndLoop.Text = TimeSpan.FromSeconds(BASS_ChannelBytes2Seconds(strm, uscrEndLoop.Value)).ToString.TrimEnd("0"c)
+        txtEndLoop.Text = TimeSpan.FromSeconds(BASS_ChannelBytes2Seconds(strm, uscrEndLoop.Value)).ToString("hh\:mm\:ss\.FFFFFFF").TrimEnd("."c)
     End Sub
 
 
@@ -777,7 +777,7 @@ Partial Public Class Guitar_Drum_Trainer_2
 
     Private Sub btnVis_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnVis.Click
         If VisWin Is Nothing OrElse VisWin.IsDisposed Then VisWin = New frmVis
-        VisWin.Channel = strmFX
+        VisWin.Channel = Function() strmFX
         VisWin.Show()
     End Sub
 #End Region

@@ -9,9 +9,9 @@ Public Class frmVis
     Friend WithEvents pgbRight As New ProgressBar
     Friend WithEvents tmrVis As New Timer
     ''' <summary>
-    ''' The handle of the stream whose levels are shown.
+    ''' Gives the handle of the stream being played, whose levels are shown.
     ''' </summary>
-    Friend Channel As Integer
+    Friend Channel As Func(Of Integer)
 
     Public Sub New()
         MyBase.New()
@@ -29,7 +29,7 @@ Public Class frmVis
 
     Private Sub tmrVis_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles tmrVis.Tick
         ' The level holds the left peak in its low word and the right peak in its high word.
-        Dim level As Integer = BassLib2.Bass.BASS_ChannelGetLevel(Channel)
+        Dim level As Integer = BassLib2.Bass.BASS_ChannelGetLevel(Channel())
         pgbLeft.Value = level And &HFFFF
         pgbRight.Value = (level >> 16) And &HFFFF
     End Sub

@@ -174,6 +174,8 @@ Public Class JobTests
         f.btnGoLoopEnd.PerformClick()
         f.btnGoLoopStart.PerformClick()
         Assert.Contains("position set to " & f.txtStartLoop.Text.Substring(7, 3), Device.ToString())
+        UserScroll(f.uscrEndLoop, 10 * 44100 * 4)
+        Assert.Equal("00:00:10", f.txtEndLoop.Text)
     End Sub
 
     <Fact>
@@ -197,6 +199,8 @@ Public Class JobTests
         Assert.True(WaitFor(Function() vis.pgbLeft.Value > 0 And vis.pgbRight.Value > 0))
         f.btnStop.PerformClick()
         Assert.True(WaitFor(Function() vis.pgbLeft.Value = 0 And vis.pgbRight.Value = 0))
+        f.btnPlay.PerformClick()
+        Assert.True(WaitFor(Function() vis.pgbLeft.Value > 0 And vis.pgbRight.Value > 0))
         vis.Close()
     End Sub
 
