@@ -104,17 +104,17 @@ Public MustInherit Class Harness
     End Sub
 
     ''' <summary>
-    ''' A stereo 16-bit 44100 Hz WAV file of a 440 Hz tone, made in the temp folder.
+    ''' A stereo 16-bit WAV file of a 440 Hz tone, made in the temp folder.
     ''' </summary>
-    Protected Shared Function MakeWav(ByVal seconds As Double) As String
-        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "gdt-" & seconds & "s.wav")
-        Dim frames As Integer = CInt(seconds * 44100)
+    Protected Shared Function MakeWav(ByVal seconds As Double, Optional ByVal rate As Integer = 44100) As String
+        Dim path As String = IO.Path.Combine(IO.Path.GetTempPath(), "gdt-" & seconds & "s-" & rate & ".wav")
+        Dim frames As Integer = CInt(seconds * rate)
         Using w As New BinaryWriter(File.Create(path))
             w.Write("RIFF".ToCharArray()) : w.Write(36 + frames * 4) : w.Write("WAVEfmt ".ToCharArray())
-            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(2)) : w.Write(44100) : w.Write(44100 * 4) : w.Write(CShort(4)) : w.Write(CShort(16))
+            w.Write(16) : w.Write(CShort(1)) : w.Write(CShort(2)) : w.Write(rate) : w.Write(rate * 4) : w.Write(CShort(4)) : w.Write(CShort(16))
             w.Write("data".ToCharArray()) : w.Write(frames * 4)
             For i As Integer = 0 To frames - 1
-                Dim s As Short = CShort(12000 * Math.Sin(2 * Math.PI * 440 * i / 44100))
+                Dim s As Short = CShort(12000 * Math.Sin(2 * Math.PI * 440 * i / rate))
                 w.Write(s) : w.Write(s)
             Next
         End Using

@@ -10,8 +10,9 @@ Public Class JobTests
         Assert.True(f.Visible)
         Assert.NotEqual("", f.Text)
         Assert.Equal({"File", "Help"}, f.Menu.MenuItems.Cast(Of MenuItem).Select(Function(m) m.Text.Replace("&", "")))
-        Assert.Contains(f.mnuExit, f.mnuItemFile.MenuItems.Cast(Of MenuItem))
-        Assert.Contains(f.mnuDonate, f.MenuItem1.MenuItems.Cast(Of MenuItem))
+        Assert.Equal({f.mnuExit}, f.mnuItemFile.MenuItems.Cast(Of MenuItem))
+        Assert.Equal({f.MenuItem2, f.mnuDonate}, f.MenuItem1.MenuItems.Cast(Of MenuItem))
+        Assert.Equal({"Exit", "-", "Donate..."}, {f.mnuExit.Text, f.MenuItem2.Text, f.mnuDonate.Text}.Select(Function(t) t.Replace("&", "")))
         Assert.True(f.pgrProperties.Visible)
         Dim controls = f.pnlPlayer.Controls.Cast(Of Control).ToList()
         For Each c In controls
@@ -43,12 +44,12 @@ Public Class JobTests
 
     <Fact>
     Public Sub Play_ShowsTheTimesAndMovesTheBars()
-        OpenAndPlay(MakeWav(5))
+        OpenAndPlay(MakeWav(5, 48000))
         Pump(400)
         Assert.Contains("Elapsed: 0:00:00", f.Label1.Text)
         Assert.Contains("Remain: 0:00:04", f.Label1.Text)
         Assert.Contains("Total: 0:00:05", f.Label1.Text)
-        Assert.Contains("Sample Rate: 44,100", f.Label1.Text)
+        Assert.Contains("Sample Rate: 48,000", f.Label1.Text)
         Assert.True(f.uscrSeek.Value > 0 And f.upgProgress.Value > 0)
         Assert.False(f.btnPlay.Enabled)
     End Sub
@@ -70,7 +71,9 @@ Public Class JobTests
     <Fact>
     Public Sub Stop_StopsAndResetsTheBars()
         OpenAndPlay(MakeWav(5))
+        f.btnPause.PerformClick()
         f.btnStop.PerformClick()
+        Assert.Equal("Pause", f.btnPause.Text)
         Assert.True(f.btnPlay.Enabled)
         Assert.Equal(0, f.uscrSeek.Value)
         Assert.Equal(0, f.upgProgress.Value)
@@ -115,12 +118,15 @@ Public Class JobTests
         Pump(600)
         Dim ratio As Double = (Position() - a) / normal
         Assert.InRange(ratio, 1.6, 2.4)
+        f.btnNormalSpeed.PerformClick()
+        Assert.Equal("0", f.upgSpeed.Text)
+        Assert.EndsWith("tempo 0%", Device.ToString().Trim())
         f.btnHalfSpeed.PerformClick()
         Assert.Equal(-20D, f.nudSpeed.Value)
         Assert.Contains("tempo -20%", Device.ToString())
         ClickLabel(f.lblPlusMinusSign)
         Assert.Equal("0", f.upgSpeed.Text)
-        Assert.Contains("tempo 0%", Device.ToString())
+        Assert.EndsWith("tempo 0%", Device.ToString().Trim())
     End Sub
 
     <Fact>
@@ -171,9 +177,11 @@ Public Class JobTests
             last = p
         Next
         Assert.True(passes > 0)
+        f.btnPause.PerformClick()
         f.btnGoLoopEnd.PerformClick()
+        Assert.Equal(CLng(f.uscrEndLoop.Value), Position())
         f.btnGoLoopStart.PerformClick()
-        Assert.Contains("position set to " & f.txtStartLoop.Text.Substring(7, 3), Device.ToString())
+        Assert.Equal(CLng(f.uscrStartLoop.Value), Position())
         UserScroll(f.uscrEndLoop, 10 * 44100 * 4)
         Assert.Equal("00:00:10", f.txtEndLoop.Text)
     End Sub
@@ -181,13 +189,19 @@ Public Class JobTests
     <Fact>
     Public Sub Equaliser_SetsEachBandAndZeroResetsThem()
         OpenAndPlay(MakeWav(5))
-        UserScroll(f.uscrEqA, 6)
-        UserScroll(f.uscrEqP, -9)
-        Dim log As String = Device.ToString()
-        Assert.Contains(": 80 Hz, bandwidth 9 semitones, gain +6 dB", log)
-        Assert.Contains(": 15360 Hz, bandwidth 9 semitones, gain -9 dB", log)
+        Dim bars = {f.uscrEqA, f.uscrEqB, f.uscrEqC, f.uscrEqD, f.uscrEqE, f.uscrEqF, f.uscrEqG, f.uscrEqH, f.uscrEqI, f.uscrEqJ, f.uscrEqK, f.uscrEqL, f.uscrEqM, f.uscrEqN, f.uscrEqO, f.uscrEqP}
+        Dim hz = {80, 120, 160, 240, 320, 480, 640, 960, 1280, 1920, 2560, 3840, 5120, 7680, 10240, 15360}
+        For i As Integer = 0 To 15
+            UserScroll(bars(i), i - 8)
+        Next
+        ' The last setting of each effect handle is what it plays with.
+        Dim bands As New Dictionary(Of String, String)
+        For Each m As Text.RegularExpressions.Match In Text.RegularExpressions.Regex.Matches(Device.ToString(), "EQ band (\d+): (\d+ Hz), bandwidth 9 semitones, gain (\S+) dB")
+            bands(m.Groups(1).Value) = m.Groups(2).Value & " " & m.Groups(3).Value
+        Next
+        Assert.Equal(hz.Select(Function(h, i) h & " Hz " & (i - 8).ToString("+0;-0;0")).OrderBy(Function(x) x), bands.Values.OrderBy(Function(x) x))
         f.btnZeroEq.PerformClick()
-        Assert.Equal(0, f.uscrEqA.Value + f.uscrEqP.Value)
+        Assert.True(bars.All(Function(b) b.Value = 0))
         Assert.EndsWith("15360 Hz, bandwidth 9 semitones, gain 0 dB", Device.ToString().Trim())
     End Sub
 
@@ -218,6 +232,17 @@ Public Class JobTests
                       donate.btnNoThanks.PerformClick()
                   End Sub)
         f.mnuDonate.PerformClick()
+        Dim stayedOpen As Boolean = False
+        WhenModal("frmDonate", Sub(d)
+                                   CType(d, frmDonate).Button1.PerformClick()
+                                   ' Closes the dialog if Button1 did not, so the test goes on.
+                                   WhenModal("frmDonate", Sub(again)
+                                                              stayedOpen = True
+                                                              again.Close()
+                                                          End Sub)
+                               End Sub)
+        f.mnuDonate.PerformClick()
+        Assert.False(stayedOpen)
         Assert.True(donate.IsDisposed Or Not donate.Visible)
         Assert.Equal("Click to donate $35.25 through PayPal", donate.btnPayPal.Text)
         Assert.True(WaitFor(Function() File.Exists(log) AndAlso File.ReadAllLines(log).Length = 2))
