@@ -47,8 +47,6 @@ Public Class ID3Tag
     ''' A field is Latin-1 text padded with zeros or spaces.
     ''' </summary>
     Private Shared Function GetField(ByVal data() As Byte, ByVal start As Integer, ByVal length As Integer) As String
-        Dim text As String = Encoding.GetEncoding(28591).GetString(data, start, length)
-        If text.IndexOf(ChrW(0)) >= 0 Then text = text.Substring(0, text.IndexOf(ChrW(0)))
-        Return text.TrimEnd()
+        Return Encoding.GetEncoding(28591).GetString(data, start, length).Split(ChrW(0))(0).TrimEnd()
     End Function
 End Class
