@@ -120,6 +120,9 @@ Partial Public Class Guitar_Drum_Trainer_2
 
 #Region "PLAY CONTROLS"
     Private Sub btnPlay_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPlay.Click
+        ' The streams made on open are freed before new ones take their handles.
+        BASS_FX_TempoFree(strmFX)
+        BASS_StreamFree(strm)
         strm = BASS_StreamCreateFile(BassBool.BASS_FALSE, txtFileName.Text, 0, 0, StreamCreateFile.BASS_STREAM_DECODE)
 
         If strm = Nothing Then
@@ -166,7 +169,7 @@ Partial Public Class Guitar_Drum_Trainer_2
 
         ' Applies the current speed and pitch settings to the new tempo stream before the other
         ' settings.
-        BASS_FX_TempoSet(strmFX, nudSpeed.Value, uscrVolume.Value, nudPitch.Value)
+        BASS_FX_TempoSet(strmFX, nudSpeed.Value, CI.freq, nudPitch.Value)
         setSpeedProgress(nudSpeed.Value)
         setVolume(uscrVolume.Value)
         doPitch()
@@ -187,7 +190,7 @@ Partial Public Class Guitar_Drum_Trainer_2
         BASS_Start()
         RetVal = BASS_FX_TempoStopAndFlush(strmFX)
 
-        BASS_FX_TempoFree(strm)
+        BASS_FX_TempoFree(strmFX)
         BASS_StreamFree(strm)
 
         btnStop.Enabled = False
@@ -211,7 +214,7 @@ Partial Public Class Guitar_Drum_Trainer_2
         BASS_Start()
         RetVal = BASS_FX_TempoStopAndFlush(strmFX)
 
-        BASS_FX_TempoFree(strm)
+        BASS_FX_TempoFree(strmFX)
         BASS_StreamFree(strm)
 
         btnStop.Enabled = False
@@ -231,7 +234,7 @@ Partial Public Class Guitar_Drum_Trainer_2
     Private Sub btnPause_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPause.Click
         ' A successful channel pause means playback was running, so output is paused and the
         ' button offers Resume. A failed pause is taken as a resume request.
-        BB = BASS_ChannelPause(strm)
+        BB = BASS_ChannelPause(strmFX)
         BASS_Pause()
 
         If BB = BassBool.BASS_TRUE Then
@@ -305,7 +308,7 @@ Partial Public Class Guitar_Drum_Trainer_2
         "Samples: " + Format(BASS_ChannelGetPosition(strm), "###,###,###,###,##0").ToString + ControlChars.NewLine + _
         "Sample Rate: " + Format(CI.freq, "###,##0")
 
-        If BB = BassBool.BASS_TRUE Then
+        If BASS_ChannelGetPosition(strm) >= 0 Then
             uscrSeek.Value = BASS_ChannelGetPosition(strm)
         End If
 
@@ -359,7 +362,7 @@ Partial Public Class Guitar_Drum_Trainer_2
 #Region "SPEEDCONTROL"
 
     Private Sub nudSpeed_ValueChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles nudSpeed.ValueChanged
-        BASS_FX_TempoSet(strmFX, nudSpeed.Value, uscrVolume.Value, nudPitch.Value)
+        BASS_FX_TempoSet(strmFX, nudSpeed.Value, CI.freq, nudPitch.Value)
         setSpeedProgress(nudSpeed.Value)
     End Sub
 
@@ -368,7 +371,7 @@ Partial Public Class Guitar_Drum_Trainer_2
     End Sub
 
     Private Sub doSpeed()
-        BASS_FX_TempoSet(strmFX, nudSpeed.Value, uscrVolume.Value, nudPitch.Value)
+        BASS_FX_TempoSet(strmFX, nudSpeed.Value, CI.freq, nudPitch.Value)
         setSpeedProgress(nudSpeed.Value)
     End Sub
 
@@ -403,7 +406,7 @@ Partial Public Class Guitar_Drum_Trainer_2
     End Sub
 
     Private Sub doPitch()
-        BASS_FX_TempoSet(strmFX, nudSpeed.Value, uscrVolume.Value, nudPitch.Value)
+        BASS_FX_TempoSet(strmFX, nudSpeed.Value, CI.freq, nudPitch.Value)
     End Sub
 
 #End Region

@@ -221,7 +221,7 @@ Namespace BassLib2
                 Case ERR_ILLTYPE : Return "The effect type is not supported; only the parametric EQ (7) is."
                 Case ERR_ILLPARAM : Return "A parameter is out of range or not supported."
                 Case ERR_NOPLAY : Return "The channel is not playing."
-                Case ERR_DECODE : Return "A decoding stream cannot be played itself; play its tempo stream."
+                Case ERR_DECODE : Return "A decoding stream cannot be played or paused itself; use its tempo stream."
                 Case ERR_FILEFORM : Return "The file is not in a supported format (WAV, MP3 or Ogg Vorbis)."
                 Case ERR_NOTDECODE : Return "A tempo stream needs a source made with BASS_STREAM_DECODE."
                 Case Else : Return "Unknown error code " & code & "."
@@ -316,11 +316,12 @@ Namespace BassLib2
             End SyncLock
         End Function
 
-        ' Pauses a playing channel; the source and its tempo stream name the same playback.
+        ' Pauses a playing channel through its tempo stream (or a non-decoding stream).
         Public Shared Function BASS_ChannelPause(handle As Integer) As BassBool
             SyncLock Gate
                 Dim c = Find(handle)
                 If c Is Nothing Then Return Fail(ERR_HANDLE)
+                If handle = c.Handle AndAlso c.Decode Then Return Fail(ERR_DECODE)
                 If c.State = PlayingMode.BASS_ACTIVE_PAUSED Then Return Fail(ERR_ALREADY)
                 If c.State = PlayingMode.BASS_ACTIVE_STOPPED Then Return Fail(ERR_NOPLAY)
                 c.State = PlayingMode.BASS_ACTIVE_PAUSED
@@ -483,8 +484,8 @@ Namespace BassLib2
             End SyncLock
         End Function
 
-        ' Tempo in percent (above -100) and pitch in semitones (-60..60). The third value is
-        ' accepted and ignored: the program passes its volume level there.
+        ' Tempo in percent (above -100), sample rate in Hz (0 or below leaves it as is) and pitch
+        ' in semitones (-60..60).
         Public Shared Function BASS_FX_TempoSet(handle As Integer, tempo As Single, rate As Single, pitch As Single) As Bass.BassBool
             SyncLock Bass.Gate
                 Dim c = Bass.Find(handle)
@@ -492,6 +493,7 @@ Namespace BassLib2
                 If Not (tempo > -100 AndAlso tempo <= 5000 AndAlso pitch >= -60 AndAlso pitch <= 60) Then Return Bass.Fail(Bass.ERR_ILLPARAM)
                 If tempo <> c.Tempo Then Bass.Log(String.Format(CultureInfo.InvariantCulture, "{0} tempo {1:+0.#;-0.#;0}%", c.Name, tempo))
                 If pitch <> c.Pitch Then Bass.Log(String.Format(CultureInfo.InvariantCulture, "{0} pitch {1:+0.#;-0.#;0} semitones", c.Name, pitch))
+                If rate > 0 AndAlso rate <> c.Rate Then Bass.Log(c.Name & " sample rate " & rate & " Hz") : c.Rate = CInt(rate)
                 c.Tempo = tempo : c.Pitch = pitch
                 Return Bass.Ok()
             End SyncLock

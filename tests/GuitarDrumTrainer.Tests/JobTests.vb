@@ -50,6 +50,8 @@ Public Class JobTests
         Assert.Contains("Remain: 0:00:04", f.Label1.Text)
         Assert.Contains("Total: 0:00:05", f.Label1.Text)
         Assert.Contains("Sample Rate: 48,000", f.Label1.Text)
+        ' The elapsed time follows the clock: the tempo stream plays at the file's own sample rate.
+        Assert.InRange(Position() / (48000 * 4.0), 0.3, 2.0)
         Assert.True(f.uscrSeek.Value > 0 And f.upgProgress.Value > 0)
         Assert.False(f.btnPlay.Enabled)
     End Sub
