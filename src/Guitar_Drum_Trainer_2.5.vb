@@ -302,10 +302,10 @@ Partial Public Class Guitar_Drum_Trainer_2
         ' stream.
         posts = tlen - poses
 
-        Label1.Text = " Elapsed: " + Bass.FixTimespan(poses) + " [ " + Format(poses, "000.000").ToString + " ]" + ControlChars.NewLine + _
-        "+ Remain: " + Bass.FixTimespan(posts) + " [ " + Format(posts, "000.000").ToString + " ]" + ControlChars.NewLine + _
-        "=  Total: " + Bass.FixTimespan(tlen) + " [ " + Format(tlen, "000.000").ToString + " ]" + ControlChars.NewLine + _
-        "Samples: " + Format(BASS_ChannelGetPosition(strm), "###,###,###,###,##0").ToString + ControlChars.NewLine + _
+        Label1.Text = " Elapsed: " + Bass.FixTimespan(poses) + " [ " + Format(poses, "000.000") + " ]" + ControlChars.NewLine + _
+        "+ Remain: " + Bass.FixTimespan(posts) + " [ " + Format(posts, "000.000") + " ]" + ControlChars.NewLine + _
+        "=  Total: " + Bass.FixTimespan(tlen) + " [ " + Format(tlen, "000.000") + " ]" + ControlChars.NewLine + _
+        "Samples: " + Format(BASS_ChannelGetPosition(strm), "###,###,###,###,##0") + ControlChars.NewLine + _
         "Sample Rate: " + Format(CI.freq, "###,##0")
 
         If BASS_ChannelGetPosition(strm) >= 0 Then

@@ -37,15 +37,15 @@ Public Class frmDonate
     End Sub
 
     Private Sub btnShareit_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnShareit.Click
-        Dim url As Object = "https://secure.shareit.com/shareit/checkout.html?PRODUCT[YOUR_PRODUCT_ID]=1&languageid=1&stylefrom=YOUR_PRODUCT_ID"
+        Dim url As String = "https://secure.shareit.com/shareit/checkout.html?PRODUCT[YOUR_PRODUCT_ID]=1&languageid=1&stylefrom=YOUR_PRODUCT_ID"
         ' This launches Internet Explorer by name, not the default browser.
-        System.Diagnostics.Process.Start("iexplore.exe", CStr(url))
+        System.Diagnostics.Process.Start("iexplore.exe", url)
     End Sub
 
     Private Sub btnPayPal_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnPayPal.Click
         ' The amount comes from nudPayPal, which the designer keeps between 5 and 1000 with two
         ' decimal places, so it is never empty or zero. CStr formats it with the current culture.
-        Dim url As Object = "https://www.paypal.com/xclick/" & _
+        Dim url As String = "https://www.paypal.com/xclick/" & _
             "business=donations%40trainer.example" & _
             "&item_name=Guitar+and+Drum+Trainer+2" & _
             "&item_number=Guitar_and_Drum_Trainer_2_donation_20" & _
@@ -53,7 +53,7 @@ Public Class frmDonate
             "&no_note=1" & _
             "&currency_code=USD"
         ' This launches Internet Explorer by name, not the default browser.
-        System.Diagnostics.Process.Start("iexplore.exe", CStr(url))
+        System.Diagnostics.Process.Start("iexplore.exe", url)
     End Sub
 
     Private Sub nudPayPal_ValueChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles nudPayPal.ValueChanged
