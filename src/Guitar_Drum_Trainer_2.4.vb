@@ -1,8 +1,6 @@
 Imports System.Drawing.Design
 Imports System.Runtime.InteropServices
 Imports System.Text
-Imports Un4seen.Bass
-Imports Guitar_Drum_Trainer.DShowDirectShow
 Imports System.ComponentModel
 Partial Public Class Guitar_Drum_Trainer_2
 
