@@ -526,9 +526,9 @@ Partial Public Class Guitar_Drum_Trainer_2
         Me.uscrEqH.Enabled = CType(resources.GetObject("uscrEqH.Enabled"), Boolean)
         Me.uscrEqH.Font = CType(resources.GetObject("uscrEqH.Font"), System.Drawing.Font)
         Me.uscrEqH.ImeMode = CType(resources.GetObject("uscrEqH.ImeMode"), System.Windows.Forms.ImeMode)
-        Me.InitializeComponentPart2()
-        Me.InitializeComponentPart3()
-        Me.InitializeComponentPart4()
+        Me.InitializeEqualizerPanPitch()
+        Me.InitializeSeekVolumeSpeed()
+        Me.InitializeButtonsMenus()
     End Sub
 
 End Class

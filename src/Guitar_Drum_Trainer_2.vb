@@ -18,6 +18,8 @@ Imports BassLib2
 
 Partial Public Class Guitar_Drum_Trainer_2
     Inherits System.Windows.Forms.Form
+
+#Region "Controls"
     Friend WithEvents btnSkipM10 As System.Windows.Forms.Button
     Friend WithEvents btnSkipCustom As System.Windows.Forms.Button
     Friend WithEvents nudSpeed As System.Windows.Forms.NumericUpDown
@@ -95,6 +97,9 @@ Partial Public Class Guitar_Drum_Trainer_2
     Friend WithEvents ttpTips As System.Windows.Forms.ToolTip
     Friend WithEvents uscrEqH As Infragistics.Win.UltraWinScrollBar.UltraScrollBar
     Friend WithEvents Splitter1 As System.Windows.Forms.Splitter
+
+#End Region
+
     Private components As System.ComponentModel.IContainer
     ''' <summary>
     ''' BASS never returns 0 as a valid handle, so 0 here means no stream has been created yet.

@@ -7,7 +7,7 @@ Partial Public Class Guitar_Drum_Trainer_2
     Inherits System.Windows.Forms.Form
 
     <System.Diagnostics.DebuggerStepThrough()> _
-    Private Sub InitializeComponentPart4()
+    Private Sub InitializeButtonsMenus()
         'get all the localisable resources!
         Dim rsres As System.Resources.ResourceManager = New System.Resources.ResourceManager(GetType(Guitar_Drum_Trainer_2))
         Me.btnNormalSpeed.Location = CType(rsres.GetObject("btnNormalSpeed.Location"), System.Drawing.Point)
